@@ -14,4 +14,17 @@ Public Class VALTAVELTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub InstallRunsSetupWithChosenInstanceAndCloses()
+        Dim log As String = IO.Path.Combine(Application.StartupPath, "VALTAVEL2005.log")
+        IO.File.Delete(log)
+        Using form As New SQL.VALTAVEL
+            form.Show()
+            Find(form, "cboServer").SelectedItem = "RALRARIX3"
+            Find(form, "btnNext").PerformClick()
+            Assert.Equal("/qb INSTANCENAME=RALRARIX3 ADDLOCAL=All SECURITYMODE=SQL SAPWD=changeme DISABLENETWORKPROTOCOLS=0 SQLAUTOSTART=1 SQLBROWSERAUTOSTART=1", IO.File.ReadAllLines(log).Last())
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
+
 End Class
