@@ -27,4 +27,25 @@ Public Class VALTAVELTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LoadListsEachInstanceOnceAndEmptyWithoutBrowser()
+        Using form As New SQL.VALTAVEL
+            form.Show()
+            Dim list As ListBox = Find(form, "lbServer")
+            Find(form, "btnLoad").PerformClick()
+            Assert.Empty(list.Items)
+            Dim browser As New ProcessStartInfo(IO.Path.Combine(Application.StartupPath, "SqlBrowser.exe"), "MSSQLSERVER RALRARIX2") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            Using server As Process = Process.Start(browser)
+                server.StandardOutput.ReadLine()
+                Try
+                    Find(form, "btnLoad").PerformClick()
+                    Find(form, "btnLoad").PerformClick()
+                    Assert.Equal({"", "RALRARIX2"}, list.Items.Cast(Of String)())
+                Finally
+                    server.Kill()
+                End Try
+            End Using
+        End Using
+    End Sub
+
 End Class
