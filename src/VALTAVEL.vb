@@ -8,7 +8,7 @@ Public Class VALTAVEL
         Me.Cursor = Cursors.WaitCursor
         btnNext.Enabled = False
         ' Wait is True, so the form stays blocked until the installer exits.
-        Shell(Application.StartupPath + "/VALTAVEL2005.exe /qb INSTANCENAME=" & Me.cboServer.Text & " ADDLOCAL=All SECURITYMODE=SQL SAPWD=changeme DISABLENETWORKPROTOCOLS=0 SQLAUTOSTART=1 SQLBROWSERAUTOSTART=1", AppWinStyle.MinimizedFocus, True)
+        Shell(Application.StartupPath + "/VALTAVEL2005.exe /qb INSTANCENAME=" & Me.cboServer.Text & " ADDLOCAL=All SECURITYMODE=SQL SAPWD=" & System.Configuration.ConfigurationManager.AppSettings("SAPWD") & " DISABLENETWORKPROTOCOLS=0 SQLAUTOSTART=1 SQLBROWSERAUTOSTART=1", AppWinStyle.MinimizedFocus, True)
         Application.DoEvents()
         Me.Close()
         Me.Cursor = Cursors.Default

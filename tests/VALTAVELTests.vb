@@ -22,7 +22,7 @@ Public Class VALTAVELTests
             form.Show()
             Find(form, "cboServer").SelectedItem = "RALRARIX3"
             Find(form, "btnNext").PerformClick()
-            Assert.Equal("/qb INSTANCENAME=RALRARIX3 ADDLOCAL=All SECURITYMODE=SQL SAPWD=changeme DISABLENETWORKPROTOCOLS=0 SQLAUTOSTART=1 SQLBROWSERAUTOSTART=1", IO.File.ReadAllLines(log).Last())
+            Assert.Equal("/qb INSTANCENAME=RALRARIX3 ADDLOCAL=All SECURITYMODE=SQL SAPWD=Site#Pwd1 DISABLENETWORKPROTOCOLS=0 SQLAUTOSTART=1 SQLBROWSERAUTOSTART=1", IO.File.ReadAllLines(log).Last())
             Assert.True(form.IsDisposed)
         End Using
     End Sub
