@@ -1,6 +1,4 @@
-Imports System.Decimal
 Imports System.Data
-Imports System.Data.SqlClient
 Public Class VALTAVEL
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
