@@ -29,7 +29,7 @@ Public Class VALTAVEL
         For Each row As DataRow In dt.Rows
 
             ' A default instance has no instance name, so it shows as an empty line.
-            lbServer.Items.Add([row]("InstanceName").ToString())
+            lbServer.Items.Add(row("InstanceName").ToString())
 
         Next
 
